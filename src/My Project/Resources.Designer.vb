@@ -1,0 +1,25 @@
+' The project's strongly typed access to My Project/Resources.resx.
+Namespace My.Resources
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    resourceMan = New Global.System.Resources.ResourceManager("LorbeVel.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        Friend ReadOnly Property footergrad() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("footergrad"), System.Drawing.Bitmap)
+            End Get
+        End Property
+    End Module
+End Namespace
